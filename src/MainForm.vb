@@ -54,7 +54,7 @@ Public Class MainForm
     Private Sub btnPasteScript_Click(sender As Object, e As EventArgs) Handles btnPasteScript.Click
         ' The main form is hidden, not closed, so FormClosing does not run and the name is not
         ' saved yet.
-        My.Forms.ScriptForm.Show()
+        My.Forms.AboutForm.Show()
         Me.Visible = False
     End Sub
     ''' <summary>

@@ -10,7 +10,7 @@ Public Class SplashScreen
 
         ' Show the main window before closing; shutdown waits until all forms close, so the app
         ' keeps running.
-        Main_window.Show()
+        MainForm.Show()
         Close()
     End Sub
 End Class

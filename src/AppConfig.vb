@@ -1,0 +1,3 @@
+Module AppConfig
+    Public VersionString As String
+End Module
