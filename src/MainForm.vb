@@ -204,9 +204,9 @@ Public Class MainForm
     ''' to their defaults.
     ''' </summary>
     Private Sub btnReset_Click(sender As Object, e As EventArgs) Handles btnReset.Click
-        If My.Computer.FileSystem.FileExists("C:\Windows\Temp\MessageBox.txt") Then
+        If My.Computer.FileSystem.FileExists(strFileToWriteLoad) Then
             Dim myStreamReader As StreamReader
-            myStreamReader = New StreamReader("C:\Windows\Temp\MessageBox.txt")
+            myStreamReader = New StreamReader(strFileToWriteLoad)
             txtSavedScript.Text = myStreamReader.ReadLine
             If txtSavedScript.Text = String.Empty Then
                 txtSavedScript.Text = "Saved message :"
