@@ -2,14 +2,14 @@ Imports PureComponents.EntrySet
 Imports System.IO
 
 Public Class MainForm
-    Dim lngLibrary As Integer, lngResult As Integer
-    Dim strCodeTitle As String, strText As String, strCombination As String, strCodeAllButtons As String, strCodeText As String, strTitle As String
-    Dim lngArrayIndex As Integer, lngFirstArrayIndex As Integer, lngArraySeparated As Integer
+    Dim lngMsgBoxStyle As Integer, lngResult As Integer
+    Dim strCodeTitle As String, strText As String, strCombination As String, strCodePrompt As String, strCodeAnswers As String, strTitle As String
+    Dim lngArrayIndex As Integer, lngLastArrayIndex As Integer, lngArraySeparated As Integer
     Dim strCodeSeparated(100) As String
     Dim lngCodeResultIndex As Integer
     Dim strLoadText(10) As String
     Dim strLine As String
-    Dim lngStyle As Integer
+    Dim lngButtonStyle As Integer
     Dim strFileToWriteLoad As String, strFolder As String
     ''' <summary>
     ''' Saves the result variable name for the next session; Load reads back only the first line.
@@ -62,29 +62,29 @@ Public Class MainForm
     ''' example, 1 with Question gives 33.
     ''' </summary>
     Private Sub btnShowMessage_Click(sender As Object, e As EventArgs) Handles btnShowMessage.Click
-        lngLibrary = 0
+        lngMsgBoxStyle = 0
         If rdb7Buttons.Checked = True Then
-            lngLibrary = 0
+            lngMsgBoxStyle = 0
         ElseIf rdb6Buttons.Checked = True Then
-            lngLibrary = 1
+            lngMsgBoxStyle = 1
         ElseIf rdb5Buttons.Checked = True Then
-            lngLibrary = 2
+            lngMsgBoxStyle = 2
         ElseIf rdb4Buttons.Checked = True Then
-            lngLibrary = 3
+            lngMsgBoxStyle = 3
         ElseIf rdb3Buttons.Checked = True Then
-            lngLibrary = 4
+            lngMsgBoxStyle = 4
         ElseIf rdb2Buttons.Checked = True Then
-            lngLibrary = 5
+            lngMsgBoxStyle = 5
         End If
         If rdbNothing.Checked = True Then
         ElseIf rdbCritical.Checked = True Then
-            lngLibrary = lngLibrary + 16
+            lngMsgBoxStyle = lngMsgBoxStyle + 16
         ElseIf rdbQuestion.Checked = True Then
-            lngLibrary = lngLibrary + 32
+            lngMsgBoxStyle = lngMsgBoxStyle + 32
         ElseIf rdbWarnung.Checked = True Then
-            lngLibrary = lngLibrary + 48
+            lngMsgBoxStyle = lngMsgBoxStyle + 48
         ElseIf rdbInfo.Checked = True Then
-            lngLibrary = lngLibrary + 64
+            lngMsgBoxStyle = lngMsgBoxStyle + 64
         End If
         strText = txtText.Text
         ' Double quotes become single quotes so the text can sit inside a string literal in the
@@ -97,7 +97,7 @@ Public Class MainForm
         ' start a comment in Visual Basic.
         strText = strText.Replace(ChrW(34), ChrW(95))
         txtSavedScript.Text = strText.Replace(ChrW(39), ChrW(95))
-        lngResult = MsgBox(txtText.Text, lngLibrary, txtTitle.Text)
+        lngResult = MsgBox(txtText.Text, lngMsgBoxStyle, txtTitle.Text)
         lblCodeResultInfo.Text = lngResult.ToString
     End Sub
     ''' <summary>
@@ -105,32 +105,32 @@ Public Class MainForm
     ''' answers on the clipboard.
     ''' </summary>
     Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
-        lngLibrary = 0
+        lngMsgBoxStyle = 0
         If rdb7Buttons.Checked = True Then
-            lngLibrary = 0
+            lngMsgBoxStyle = 0
         ElseIf rdb6Buttons.Checked = True Then
-            lngLibrary = 1
+            lngMsgBoxStyle = 1
         ElseIf rdb5Buttons.Checked = True Then
-            lngLibrary = 2
+            lngMsgBoxStyle = 2
         ElseIf rdb4Buttons.Checked = True Then
-            lngLibrary = 3
+            lngMsgBoxStyle = 3
         ElseIf rdb3Buttons.Checked = True Then
-            lngLibrary = 4
+            lngMsgBoxStyle = 4
         ElseIf rdb2Buttons.Checked = True Then
-            lngLibrary = 5
+            lngMsgBoxStyle = 5
         End If
-        ' lngStyle keeps only the button value, taken before the icon is added, so the
+        ' lngButtonStyle keeps only the button value, taken before the icon is added, so the
         ' answer-handling template does not depend on the icon.
-        lngStyle = lngLibrary
+        lngButtonStyle = lngMsgBoxStyle
         If rdbNothing.Checked = True Then
         ElseIf rdbCritical.Checked = True Then
-            lngLibrary = lngLibrary + 16
+            lngMsgBoxStyle = lngMsgBoxStyle + 16
         ElseIf rdbQuestion.Checked = True Then
-            lngLibrary = lngLibrary + 32
+            lngMsgBoxStyle = lngMsgBoxStyle + 32
         ElseIf rdbWarnung.Checked = True Then
-            lngLibrary = lngLibrary + 48
+            lngMsgBoxStyle = lngMsgBoxStyle + 48
         ElseIf rdbInfo.Checked = True Then
-            lngLibrary = lngLibrary + 64
+            lngMsgBoxStyle = lngMsgBoxStyle + 64
         End If
         strText = txtText.Text
         txtText.Text = strText.Replace(ChrW(34), ChrW(39))
@@ -146,57 +146,57 @@ Public Class MainForm
         Loop Until lngArrayIndex > 100
         strCodeSeparated(0) = txtText.Text
         strCombination = vbCrLf
-        lngFirstArrayIndex = 0
+        lngLastArrayIndex = 0
         ' Each pass splits the current segment at its first line break and moves on to the tail.
-        ' It ends when a segment has none, leaving lngFirstArrayIndex on the last segment. The
+        ' It ends when a segment has none, leaving lngLastArrayIndex on the last segment. The
         ' array holds indices 0 to 100, so at most 100 line breaks fit.
         Do
-            lngArrayIndex = InStr(strCodeSeparated(lngFirstArrayIndex), strCombination, CompareMethod.Binary)
+            lngArrayIndex = InStr(strCodeSeparated(lngLastArrayIndex), strCombination, CompareMethod.Binary)
             If lngArrayIndex > 0 Then
                 ' InStr is 1-based and vbCrLf is two characters long, so the tail skips both.
                 ' Example: "ab" & vbCrLf & "cd" gives position 3, Right(…, 6 - 4) = "cd" and
                 ' Left(…, 2) = "ab".
-                strCodeSeparated(lngFirstArrayIndex + 1) = Microsoft.VisualBasic.Right(strCodeSeparated(lngFirstArrayIndex), Len(strCodeSeparated(lngFirstArrayIndex)) - (lngArrayIndex + 1))
-                strCodeSeparated(lngFirstArrayIndex) = Microsoft.VisualBasic.Left(strCodeSeparated(lngFirstArrayIndex), lngArrayIndex - 1)
-                lngFirstArrayIndex = lngFirstArrayIndex + 1
+                strCodeSeparated(lngLastArrayIndex + 1) = Microsoft.VisualBasic.Right(strCodeSeparated(lngLastArrayIndex), Len(strCodeSeparated(lngLastArrayIndex)) - (lngArrayIndex + 1))
+                strCodeSeparated(lngLastArrayIndex) = Microsoft.VisualBasic.Left(strCodeSeparated(lngLastArrayIndex), lngArrayIndex - 1)
+                lngLastArrayIndex = lngLastArrayIndex + 1
             End If
         Loop Until lngArrayIndex = 0
-        strCodeAllButtons = String.Empty
-        If lngFirstArrayIndex = 0 Then
-            strCodeAllButtons = """" + strCodeSeparated(0) + """"
+        strCodePrompt = String.Empty
+        If lngLastArrayIndex = 0 Then
+            strCodePrompt = """" + strCodeSeparated(0) + """"
         Else
             ' Segments are joined with " & vbCrLf & " so the generated MsgBox call rebuilds the
             ' line breaks. Only the last segment has no trailing join.
-            For lngArraySeparated = 0 To lngFirstArrayIndex
-                If lngArraySeparated = lngFirstArrayIndex Then
-                    strCodeAllButtons = strCodeAllButtons + """" + strCodeSeparated(lngArraySeparated) + """"
+            For lngArraySeparated = 0 To lngLastArrayIndex
+                If lngArraySeparated = lngLastArrayIndex Then
+                    strCodePrompt = strCodePrompt + """" + strCodeSeparated(lngArraySeparated) + """"
                 ElseIf lngArraySeparated = 0 Then
-                    strCodeAllButtons = """" + strCodeSeparated(lngArraySeparated) + """ & vbCrLf & "
+                    strCodePrompt = """" + strCodeSeparated(lngArraySeparated) + """ & vbCrLf & "
                 Else
-                    strCodeAllButtons = strCodeAllButtons + """" + strCodeSeparated(lngArraySeparated) + """ & vbCrLf & "
+                    strCodePrompt = strCodePrompt + """" + strCodeSeparated(lngArraySeparated) + """ & vbCrLf & "
                 End If
             Next
         End If
         ' The title becomes a comment line above the generated call.
         strCodeTitle = "' " & txtTitle.Text & strLine
-        strCodeTitle = strCodeTitle & txtSavedScript.Text & " = MsgBox(" & strCodeAllButtons & ", " & lngLibrary.ToString & ", """ & txtTitle.Text & """)"
+        strCodeTitle = strCodeTitle & txtSavedScript.Text & " = MsgBox(" & strCodePrompt & ", " & lngMsgBoxStyle.ToString & ", """ & txtTitle.Text & """)"
         ' The numbers compared are MsgBox answer codes: 1 OK, 3 Abort, 4 Retry, 6 Yes, 7 No. The
         ' Else branch takes the remaining answer.
-        If lngStyle = 0 Then
-            strCodeText = "' OK" & strLine & "If " & txtSavedScript.Text & " = 1 Then" & strLine & " MsgBox ""OK""" & strLine & strLine & "End If" & strLine
-        ElseIf lngStyle = 1 Then
-            strCodeText = "' OK, Cancel" & vbCrLf & "If " & txtSavedScript.Text & " = 1 Then" & strLine & " MsgBox ""OK""" & strLine & strLine & "Else" & strLine & " MsgBox ""Cancel""" & strLine & strLine & "End If" & strLine
-        ElseIf lngStyle = 2 Then
-            strCodeText = "' Abort, Retry, Ignore" & strLine & "If " & txtSavedScript.Text & " = 3 Then" & strLine & " MsgBox ""Abort""" & strLine & strLine & "ElseIf " & txtSavedScript.Text & " = 4 Then" & strLine & " MsgBox ""Retry""" & strLine & strLine & "Else" & strLine & " MsgBox ""Ignore""" & strLine & strLine & "End If" & strLine
-        ElseIf lngStyle = 3 Then
-            strCodeText = "' Yes, No, Cancel" & strLine & "If " & txtSavedScript.Text & " = 6 Then" & strLine & " MsgBox ""Yes""" & strLine & strLine & "ElseIf " & txtSavedScript.Text & " = 7 Then" & strLine & " MsgBox ""No""" & strLine & strLine & "Else" & strLine & " MsgBox ""Cancel""" & strLine & strLine & "End If" & strLine
-        ElseIf lngStyle = 4 Then
-            strCodeText = "' Yes, No" & strLine & "If " & txtSavedScript.Text & " = 6 Then" & strLine & " MsgBox ""Yes""" & strLine & strLine & "Else" & strLine & " MsgBox ""No""" & strLine & strLine & "End If" & strLine
-        ElseIf lngStyle = 5 Then
-            strCodeText = "' Retry, Cancel" & strLine & "If " & txtSavedScript.Text & " = 4 Then" & strLine & " MsgBox ""Retry""" & strLine & strLine & "Else" & strLine & " MsgBox ""Cancel""" & strLine & strLine & "End If" & strLine
+        If lngButtonStyle = 0 Then
+            strCodeAnswers = "' OK" & strLine & "If " & txtSavedScript.Text & " = 1 Then" & strLine & " MsgBox ""OK""" & strLine & strLine & "End If" & strLine
+        ElseIf lngButtonStyle = 1 Then
+            strCodeAnswers = "' OK, Cancel" & vbCrLf & "If " & txtSavedScript.Text & " = 1 Then" & strLine & " MsgBox ""OK""" & strLine & strLine & "Else" & strLine & " MsgBox ""Cancel""" & strLine & strLine & "End If" & strLine
+        ElseIf lngButtonStyle = 2 Then
+            strCodeAnswers = "' Abort, Retry, Ignore" & strLine & "If " & txtSavedScript.Text & " = 3 Then" & strLine & " MsgBox ""Abort""" & strLine & strLine & "ElseIf " & txtSavedScript.Text & " = 4 Then" & strLine & " MsgBox ""Retry""" & strLine & strLine & "Else" & strLine & " MsgBox ""Ignore""" & strLine & strLine & "End If" & strLine
+        ElseIf lngButtonStyle = 3 Then
+            strCodeAnswers = "' Yes, No, Cancel" & strLine & "If " & txtSavedScript.Text & " = 6 Then" & strLine & " MsgBox ""Yes""" & strLine & strLine & "ElseIf " & txtSavedScript.Text & " = 7 Then" & strLine & " MsgBox ""No""" & strLine & strLine & "Else" & strLine & " MsgBox ""Cancel""" & strLine & strLine & "End If" & strLine
+        ElseIf lngButtonStyle = 4 Then
+            strCodeAnswers = "' Yes, No" & strLine & "If " & txtSavedScript.Text & " = 6 Then" & strLine & " MsgBox ""Yes""" & strLine & strLine & "Else" & strLine & " MsgBox ""No""" & strLine & strLine & "End If" & strLine
+        ElseIf lngButtonStyle = 5 Then
+            strCodeAnswers = "' Retry, Cancel" & strLine & "If " & txtSavedScript.Text & " = 4 Then" & strLine & " MsgBox ""Retry""" & strLine & strLine & "Else" & strLine & " MsgBox ""Cancel""" & strLine & strLine & "End If" & strLine
         End If
         Clipboard.Clear()
-        Clipboard.SetText(strCodeTitle & strLine & strCodeText)
+        Clipboard.SetText(strCodeTitle & strLine & strCodeAnswers)
         lngCodeResultIndex = MsgBox("Code has been created. Clipboard updated.", MsgBoxStyle.Information, "&Information")
     End Sub
     ''' <summary>
