@@ -64,27 +64,27 @@ Public Class MainForm
     Private Sub btnShowMessage_Click(sender As Object, e As EventArgs) Handles btnShowMessage.Click
         lngMsgBoxStyle = 0
         If rdb7Buttons.Checked = True Then
-            lngMsgBoxStyle = 0
+            lngMsgBoxStyle = MsgBoxStyle.OkOnly
         ElseIf rdb6Buttons.Checked = True Then
-            lngMsgBoxStyle = 1
+            lngMsgBoxStyle = MsgBoxStyle.OkCancel
         ElseIf rdb5Buttons.Checked = True Then
-            lngMsgBoxStyle = 2
+            lngMsgBoxStyle = MsgBoxStyle.AbortRetryIgnore
         ElseIf rdb4Buttons.Checked = True Then
-            lngMsgBoxStyle = 3
+            lngMsgBoxStyle = MsgBoxStyle.YesNoCancel
         ElseIf rdb3Buttons.Checked = True Then
-            lngMsgBoxStyle = 4
+            lngMsgBoxStyle = MsgBoxStyle.YesNo
         ElseIf rdb2Buttons.Checked = True Then
-            lngMsgBoxStyle = 5
+            lngMsgBoxStyle = MsgBoxStyle.RetryCancel
         End If
         If rdbNothing.Checked = True Then
         ElseIf rdbCritical.Checked = True Then
-            lngMsgBoxStyle = lngMsgBoxStyle + 16
+            lngMsgBoxStyle = lngMsgBoxStyle + MsgBoxStyle.Critical
         ElseIf rdbQuestion.Checked = True Then
-            lngMsgBoxStyle = lngMsgBoxStyle + 32
+            lngMsgBoxStyle = lngMsgBoxStyle + MsgBoxStyle.Question
         ElseIf rdbWarnung.Checked = True Then
-            lngMsgBoxStyle = lngMsgBoxStyle + 48
+            lngMsgBoxStyle = lngMsgBoxStyle + MsgBoxStyle.Exclamation
         ElseIf rdbInfo.Checked = True Then
-            lngMsgBoxStyle = lngMsgBoxStyle + 64
+            lngMsgBoxStyle = lngMsgBoxStyle + MsgBoxStyle.Information
         End If
         strText = txtText.Text
         ' Double quotes become single quotes so the text can sit inside a string literal in the
@@ -107,30 +107,30 @@ Public Class MainForm
     Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
         lngMsgBoxStyle = 0
         If rdb7Buttons.Checked = True Then
-            lngMsgBoxStyle = 0
+            lngMsgBoxStyle = MsgBoxStyle.OkOnly
         ElseIf rdb6Buttons.Checked = True Then
-            lngMsgBoxStyle = 1
+            lngMsgBoxStyle = MsgBoxStyle.OkCancel
         ElseIf rdb5Buttons.Checked = True Then
-            lngMsgBoxStyle = 2
+            lngMsgBoxStyle = MsgBoxStyle.AbortRetryIgnore
         ElseIf rdb4Buttons.Checked = True Then
-            lngMsgBoxStyle = 3
+            lngMsgBoxStyle = MsgBoxStyle.YesNoCancel
         ElseIf rdb3Buttons.Checked = True Then
-            lngMsgBoxStyle = 4
+            lngMsgBoxStyle = MsgBoxStyle.YesNo
         ElseIf rdb2Buttons.Checked = True Then
-            lngMsgBoxStyle = 5
+            lngMsgBoxStyle = MsgBoxStyle.RetryCancel
         End If
         ' lngButtonStyle keeps only the button value, taken before the icon is added, so the
         ' answer-handling template does not depend on the icon.
         lngButtonStyle = lngMsgBoxStyle
         If rdbNothing.Checked = True Then
         ElseIf rdbCritical.Checked = True Then
-            lngMsgBoxStyle = lngMsgBoxStyle + 16
+            lngMsgBoxStyle = lngMsgBoxStyle + MsgBoxStyle.Critical
         ElseIf rdbQuestion.Checked = True Then
-            lngMsgBoxStyle = lngMsgBoxStyle + 32
+            lngMsgBoxStyle = lngMsgBoxStyle + MsgBoxStyle.Question
         ElseIf rdbWarnung.Checked = True Then
-            lngMsgBoxStyle = lngMsgBoxStyle + 48
+            lngMsgBoxStyle = lngMsgBoxStyle + MsgBoxStyle.Exclamation
         ElseIf rdbInfo.Checked = True Then
-            lngMsgBoxStyle = lngMsgBoxStyle + 64
+            lngMsgBoxStyle = lngMsgBoxStyle + MsgBoxStyle.Information
         End If
         strText = txtText.Text
         txtText.Text = strText.Replace(ChrW(34), ChrW(39))
@@ -182,17 +182,17 @@ Public Class MainForm
         strCodeTitle = strCodeTitle & txtSavedScript.Text & " = MsgBox(" & strCodePrompt & ", " & lngMsgBoxStyle.ToString & ", """ & txtTitle.Text & """)"
         ' The numbers compared are MsgBox answer codes: 1 OK, 3 Abort, 4 Retry, 6 Yes, 7 No. The
         ' Else branch takes the remaining answer.
-        If lngButtonStyle = 0 Then
+        If lngButtonStyle = MsgBoxStyle.OkOnly Then
             strCodeAnswers = "' OK" & strLine & "If " & txtSavedScript.Text & " = 1 Then" & strLine & " MsgBox ""OK""" & strLine & strLine & "End If" & strLine
-        ElseIf lngButtonStyle = 1 Then
+        ElseIf lngButtonStyle = MsgBoxStyle.OkCancel Then
             strCodeAnswers = "' OK, Cancel" & vbCrLf & "If " & txtSavedScript.Text & " = 1 Then" & strLine & " MsgBox ""OK""" & strLine & strLine & "Else" & strLine & " MsgBox ""Cancel""" & strLine & strLine & "End If" & strLine
-        ElseIf lngButtonStyle = 2 Then
+        ElseIf lngButtonStyle = MsgBoxStyle.AbortRetryIgnore Then
             strCodeAnswers = "' Abort, Retry, Ignore" & strLine & "If " & txtSavedScript.Text & " = 3 Then" & strLine & " MsgBox ""Abort""" & strLine & strLine & "ElseIf " & txtSavedScript.Text & " = 4 Then" & strLine & " MsgBox ""Retry""" & strLine & strLine & "Else" & strLine & " MsgBox ""Ignore""" & strLine & strLine & "End If" & strLine
-        ElseIf lngButtonStyle = 3 Then
+        ElseIf lngButtonStyle = MsgBoxStyle.YesNoCancel Then
             strCodeAnswers = "' Yes, No, Cancel" & strLine & "If " & txtSavedScript.Text & " = 6 Then" & strLine & " MsgBox ""Yes""" & strLine & strLine & "ElseIf " & txtSavedScript.Text & " = 7 Then" & strLine & " MsgBox ""No""" & strLine & strLine & "Else" & strLine & " MsgBox ""Cancel""" & strLine & strLine & "End If" & strLine
-        ElseIf lngButtonStyle = 4 Then
+        ElseIf lngButtonStyle = MsgBoxStyle.YesNo Then
             strCodeAnswers = "' Yes, No" & strLine & "If " & txtSavedScript.Text & " = 6 Then" & strLine & " MsgBox ""Yes""" & strLine & strLine & "Else" & strLine & " MsgBox ""No""" & strLine & strLine & "End If" & strLine
-        ElseIf lngButtonStyle = 5 Then
+        ElseIf lngButtonStyle = MsgBoxStyle.RetryCancel Then
             strCodeAnswers = "' Retry, Cancel" & strLine & "If " & txtSavedScript.Text & " = 4 Then" & strLine & " MsgBox ""Retry""" & strLine & strLine & "Else" & strLine & " MsgBox ""Cancel""" & strLine & strLine & "End If" & strLine
         End If
         Clipboard.Clear()
