@@ -3,11 +3,9 @@ Imports System.IO
 
 Public Class MainForm
     Dim lngMsgBoxStyle As Integer, lngResult As Integer
-    Dim strCodeTitle As String, strText As String, strCombination As String, strCodePrompt As String, strCodeAnswers As String, strTitle As String
+    Dim strCodeTitle As String, strCodePrompt As String, strCodeAnswers As String
     Dim lngArrayIndex As Integer, lngLastArrayIndex As Integer, lngArraySeparated As Integer
     Dim strCodeSeparated(100) As String
-    Dim lngCodeResultIndex As Integer
-    Dim strLoadText(10) As String
     Dim strLine As String
     Dim lngButtonStyle As Integer
     Dim strFileToWriteLoad As String, strFolder As String
@@ -86,17 +84,13 @@ Public Class MainForm
         ElseIf rdbInfo.Checked = True Then
             lngMsgBoxStyle = lngMsgBoxStyle + MsgBoxStyle.Information
         End If
-        strText = txtText.Text
         ' Double quotes become single quotes so the text can sit inside a string literal in the
         ' generated code. The boxes are updated too, so the preview and the code match.
-        txtText.Text = strText.Replace(ChrW(34), ChrW(39))
-        strText = txtTitle.Text
-        txtTitle.Text = strText.Replace(ChrW(34), ChrW(39))
-        strText = txtSavedScript.Text
+        txtText.Text = txtText.Text.Replace(ChrW(34), ChrW(39))
+        txtTitle.Text = txtTitle.Text.Replace(ChrW(34), ChrW(39))
         ' Both kinds of quote in the variable name become underscores, since a single quote would
         ' start a comment in Visual Basic.
-        strText = strText.Replace(ChrW(34), ChrW(95))
-        txtSavedScript.Text = strText.Replace(ChrW(39), ChrW(95))
+        txtSavedScript.Text = txtSavedScript.Text.Replace(ChrW(34), ChrW(95)).Replace(ChrW(39), ChrW(95))
         lngResult = MsgBox(txtText.Text, lngMsgBoxStyle, txtTitle.Text)
         lblCodeResultInfo.Text = lngResult.ToString
     End Sub
@@ -132,26 +126,21 @@ Public Class MainForm
         ElseIf rdbInfo.Checked = True Then
             lngMsgBoxStyle = lngMsgBoxStyle + MsgBoxStyle.Information
         End If
-        strText = txtText.Text
-        txtText.Text = strText.Replace(ChrW(34), ChrW(39))
-        strText = txtTitle.Text
-        txtTitle.Text = strText.Replace(ChrW(34), ChrW(39))
-        strText = txtSavedScript.Text
-        strText = strText.Replace(ChrW(34), ChrW(95))
-        txtSavedScript.Text = strText.Replace(ChrW(39), ChrW(95))
+        txtText.Text = txtText.Text.Replace(ChrW(34), ChrW(39))
+        txtTitle.Text = txtTitle.Text.Replace(ChrW(34), ChrW(39))
+        txtSavedScript.Text = txtSavedScript.Text.Replace(ChrW(34), ChrW(95)).Replace(ChrW(39), ChrW(95))
         lngArrayIndex = 0
         Do
             strCodeSeparated(lngArrayIndex) = String.Empty
             lngArrayIndex = lngArrayIndex + 1
         Loop Until lngArrayIndex > 100
         strCodeSeparated(0) = txtText.Text
-        strCombination = vbCrLf
         lngLastArrayIndex = 0
         ' Each pass splits the current segment at its first line break and moves on to the tail.
         ' It ends when a segment has none, leaving lngLastArrayIndex on the last segment. The
         ' array holds indices 0 to 100, so at most 100 line breaks fit.
         Do
-            lngArrayIndex = InStr(strCodeSeparated(lngLastArrayIndex), strCombination, CompareMethod.Binary)
+            lngArrayIndex = InStr(strCodeSeparated(lngLastArrayIndex), vbCrLf, CompareMethod.Binary)
             If lngArrayIndex > 0 Then
                 ' InStr is 1-based and vbCrLf is two characters long, so the tail skips both.
                 ' Example: "ab" & vbCrLf & "cd" gives position 3, Right(…, 6 - 4) = "cd" and
@@ -197,7 +186,7 @@ Public Class MainForm
         End If
         Clipboard.Clear()
         Clipboard.SetText(strCodeTitle & strLine & strCodeAnswers)
-        lngCodeResultIndex = MsgBox("Code has been created. Clipboard updated.", MsgBoxStyle.Information, "&Information")
+        MsgBox("Code has been created. Clipboard updated.", MsgBoxStyle.Information, "&Information")
     End Sub
     ''' <summary>
     ''' Restores the saved name if the file exists, and sets the text, title, buttons and icon back
